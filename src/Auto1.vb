@@ -447,10 +447,15 @@ Public Class Auto1
 
             ElseIf tipo_oraganizar = "y" Then
                 Dim archivo_copy As String
+                ' The same folder that the mover chose: "FOTOGRAFIAS 2019", "Viaje - 2019", or
+                ' "2019+++DURANTE+++2019" whenever arg_año_alt is set.
                 If arg_prefijo = "" Then
-                    archivo_copy = ruta_salida + "\" + archi.LastWriteTime.Year.ToString + "+++DURANTE+++" + archi.LastWriteTime.Year.ToString
+                    archivo_copy = ruta_salida + "\" + "FOTOGRAFIAS " + archi.LastWriteTime.Year.ToString
                 Else
                     archivo_copy = ruta_salida + "\" + arg_prefijo + archi.LastWriteTime.Year.ToString
+                End If
+                If arg_año_alt = True Then
+                    archivo_copy = ruta_salida + "\" + archi.LastWriteTime.Year.ToString + "+++DURANTE+++" + archi.LastWriteTime.Year.ToString
                 End If
 
                 If My.Computer.FileSystem.DirectoryExists(archivo_copy + "/") Then
