@@ -16,9 +16,9 @@ Public Class Auto1
 
 
     Private Sub Auto1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' The DoWork handlers write to labels and the progress bar from the worker thread; this
-        ' turns off the Windows Forms check that would otherwise throw on those cross-thread
-        ' calls.
+        ' The DoWork handlers hand their writes to labels and the progress bar to this form's
+        ' thread with Invoke: written from the worker thread, they corrupt the window's painting
+        ' under Mono and stop or crash the run. The cross-thread check stays off.
         Control.CheckForIllegalCrossThreadCalls = False
         Dim directoryData As New DirectoryInfo(ruta_entrada)  'Comprobamos el numero de archivo y la cantidad de datos
 
@@ -146,7 +146,7 @@ Public Class Auto1
                 proc = "Copiando " + archi.Name.Substring(0, 16) + "~" + archi.Extension + " ..."
             End If
 
-            Label5.Text = proc
+            Me.Invoke(Sub() Label5.Text = proc)
             ' Codes are "d", "m", "y" and "r"; any other value copies nothing but still subtracts
             ' the file size below.
             If tipo_oraganizar = "d" Then   'Ordenar por dias
@@ -167,7 +167,7 @@ Public Class Auto1
 
                 End If
 
-                ProgressBar1.Value += 1
+                Me.Invoke(Sub() ProgressBar1.Value += 1)
 
                 cant_archivosrestantes -= 1
 
@@ -187,7 +187,7 @@ Public Class Auto1
   , archivo_copy + "/" + archi.Name)
                 End If
 
-                ProgressBar1.Value += 1
+                Me.Invoke(Sub() ProgressBar1.Value += 1)
 
                 cant_archivosrestantes -= 1
 
@@ -223,7 +223,7 @@ Public Class Auto1
 
                 End If
 
-                ProgressBar1.Value += 1
+                Me.Invoke(Sub() ProgressBar1.Value += 1)
 
                 cant_archivosrestantes -= 1
 
@@ -257,7 +257,7 @@ Public Class Auto1
   , archivo_copy + "/" + archi.Name)
                 End If
 
-                ProgressBar1.Value += 1
+                Me.Invoke(Sub() ProgressBar1.Value += 1)
 
                 cant_archivosrestantes -= 1
 
@@ -277,7 +277,7 @@ Public Class Auto1
             Else
                 cant_tamañorestante = cant_tamañorestante.ToString + " MB"
             End If
-            Label13.Text = cant_archivosrestantes.ToString + " (" + cant_tamañorestante.ToString + ")"
+            Me.Invoke(Sub() Label13.Text = cant_archivosrestantes.ToString + " (" + cant_tamañorestante.ToString + ")")
         Next
     End Sub
     ''' <summary>
@@ -415,12 +415,12 @@ Public Class Auto1
                     End If
 
 
-                    ProgressBar1.Value -= 1
+                    Me.Invoke(Sub() ProgressBar1.Value -= 1)
 
                     cant_archivosrestantes -= 1
 
                 Catch ex As Exception
-                    ProgressBar1.Value -= 1
+                    Me.Invoke(Sub() ProgressBar1.Value -= 1)
 
                     cant_archivosrestantes -= 1
                 End Try
@@ -441,7 +441,7 @@ Public Class Auto1
                     ''Solo borra eso
                 End If
 
-                ProgressBar1.Value -= 1
+                Me.Invoke(Sub() ProgressBar1.Value -= 1)
 
                 cant_archivosrestantes -= 1
 
@@ -470,7 +470,7 @@ Public Class Auto1
                     End If
                 End If
 
-                ProgressBar1.Value -= 1
+                Me.Invoke(Sub() ProgressBar1.Value -= 1)
 
                 cant_archivosrestantes -= 1
 
@@ -498,7 +498,7 @@ Public Class Auto1
                     End If
                 End If
 
-                ProgressBar1.Value -= 1
+                Me.Invoke(Sub() ProgressBar1.Value -= 1)
 
                 cant_archivosrestantes -= 1
 
@@ -514,7 +514,7 @@ Public Class Auto1
             Else
                 cant_tamañorestante = cant_tamañorestante.ToString + " MB"
             End If
-            Label13.Text = cant_archivosrestantes.ToString + " (" + cant_tamañorestante.ToString + ")"
+            Me.Invoke(Sub() Label13.Text = cant_archivosrestantes.ToString + " (" + cant_tamañorestante.ToString + ")")
         Next
     End Sub
     Private Sub Subproceso_revertir_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles subproceso_revertir.RunWorkerCompleted
