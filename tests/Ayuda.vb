@@ -99,8 +99,8 @@ Module Ayuda
     End Function
 
     ''' <summary>
-    ''' Desde el menu, al que vuelve desde un resumen anterior, como un usuario: elige la operación en AñadirFotos, comienza, deja actuar a
-    ''' durante sobre Auto1 y espera el resumen.
+    ''' Desde el menu, al que vuelve desde un resumen anterior, como un usuario: elige la
+    ''' operación en AñadirFotos, comienza, deja actuar a durante sobre Auto1 y espera el resumen.
     ''' </summary>
     Function Ejecutar(origen As String, destino As String, organizar As String, Optional prefijo As String = "", Optional opcion As Boolean = False, Optional mover As Boolean = False, Optional durante As Action(Of Auto1) = Nothing) As finished_dialog
         For Each anterior In Application.OpenForms.OfType(Of finished_dialog).ToArray()
