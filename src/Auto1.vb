@@ -13,6 +13,8 @@ Public Class Auto1
     Dim cantidad_pura_total As Long = 0
     Dim cantidad_pura As Long = 0
     Dim cant_archivosrestantes As Long = 0
+    ' The source files as listed at load: the revert goes through them even once they were moved.
+    Dim archivos() As FileInfo
 
 
     Private Sub Auto1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -22,7 +24,7 @@ Public Class Auto1
         Control.CheckForIllegalCrossThreadCalls = False
         Dim directoryData As New DirectoryInfo(ruta_entrada)  'Comprobamos el numero de archivo y la cantidad de datos
 
-        Dim archivos() As FileInfo = directoryData.GetFiles
+        archivos = directoryData.GetFiles
         If arg_prefijo = Nothing Then arg_prefijo = ""
         ' VB treats an empty string as equal to Nothing, so this is False for "" and the separator
         ' is added only to a real prefix, e.g. "Viaje" becomes "Viaje - ".
@@ -157,7 +159,8 @@ Public Class Auto1
                 'Solo copiamos el archivo
                 If tipo_proceso = "c" Then
                     ' A file already present at the target makes CopyFile and MoveFile throw; the
-                    ' exception ends DoWork and the run goes straight to RunWorkerCompleted.
+                    ' exception ends DoWork and the run goes straight to RunWorkerCompleted, which
+                    ' shows it as unfinished.
                     My.Computer.FileSystem.CopyFile(archi.FullName _
   , archivo_copy + "/" + archi.Name)
 
@@ -282,9 +285,19 @@ Public Class Auto1
     End Sub
     ''' <summary>
     ''' Buttons are disabled so pause or cancel cannot act after the work ends; tiempo_final opens
-    ''' the summary a second later.
+    ''' the summary a second later. A file that could not be copied or moved ends the run as
+    ''' unfinished, with the size of the files done.
     ''' </summary>
     Private Sub Subproceso_mover_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles subproceso_mover.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            tipo_proceso = "can"
+            cant_tamañorestante = Math.Round(((cantidad_pura_total - cantidad_pura) / 1024 / 1024), 2).ToString
+            If cant_tamañorestante > 1024 Then
+                cant_tamañorestante = Math.Round(cant_tamañorestante.ToString / 1024, 2).ToString + " GB"
+            Else
+                cant_tamañorestante = cant_tamañorestante.ToString + " MB"
+            End If
+        End If
         Label5.Text = "Finalizando..."
         Button1.Enabled = False
         Button2.Enabled = False
@@ -390,8 +403,8 @@ Public Class Auto1
     End Sub
 
     Private Sub Subproceso_revertir_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles subproceso_revertir.DoWork
-        Dim directoryData As New DirectoryInfo(ruta_entrada)
-        Dim archivos() As FileInfo = directoryData.GetFiles
+        ' A move is reverted by moving each file back to the source; a copy by deleting the copy.
+        Dim revertir_mover As Boolean = tipo_proceso = "m"
         For Each archi As FileInfo In archivos
             ' Set inside the loop, so with an empty source folder tipo_proceso keeps its earlier
             ' code and the summary does not show a revert.
@@ -403,7 +416,11 @@ Public Class Auto1
                 Try
                     If My.Computer.FileSystem.DirectoryExists(archivo_copy + "/") Then
                         If My.Computer.FileSystem.FileExists(archivo_copy + "/" + archi.Name) Then
-                            My.Computer.FileSystem.DeleteFile(archivo_copy + "/" + archi.Name)
+                            If revertir_mover Then
+                                My.Computer.FileSystem.MoveFile(archivo_copy + "/" + archi.Name, archi.FullName)
+                            Else
+                                My.Computer.FileSystem.DeleteFile(archivo_copy + "/" + archi.Name)
+                            End If
                         End If
                     End If
                     'Y si está vacio el archivo??.
@@ -430,14 +447,19 @@ Public Class Auto1
                 Dim archivo_copy As String = ruta_salida + "\" + arg_prefijo + Meses(archi.LastWriteTime.Month).ToString + " " + archi.LastWriteTime.Year.ToString
                 If My.Computer.FileSystem.DirectoryExists(archivo_copy + "/") Then
                     If My.Computer.FileSystem.FileExists(archivo_copy + "/" + archi.Name) Then
-                        My.Computer.FileSystem.DeleteFile(archivo_copy + "/" + archi.Name)
+                        If revertir_mover Then
+                            My.Computer.FileSystem.MoveFile(archivo_copy + "/" + archi.Name, archi.FullName)
+                        Else
+                            My.Computer.FileSystem.DeleteFile(archivo_copy + "/" + archi.Name)
+                        End If
                     End If
                 End If
 
                 If My.Computer.FileSystem.DirectoryExists(archivo_copy + "/") Then
-                    ' This deletes the whole month folder with everything in it, not only the file
-                    ' above.
-                    My.Computer.FileSystem.DeleteDirectory(archivo_copy + "/", FileIO.DeleteDirectoryOption.DeleteAllContents)
+                    ' The month folder is removed only when no file is left in it or below it.
+                    If My.Computer.FileSystem.GetFiles(archivo_copy + "/", FileIO.SearchOption.SearchAllSubDirectories, "*").Count = 0 Then
+                        My.Computer.FileSystem.DeleteDirectory(archivo_copy + "/", FileIO.DeleteDirectoryOption.DeleteAllContents)
+                    End If
                     ''Solo borra eso
                 End If
 
@@ -460,7 +482,11 @@ Public Class Auto1
 
                 If My.Computer.FileSystem.DirectoryExists(archivo_copy + "/") Then
                     If My.Computer.FileSystem.FileExists(archivo_copy + "/" + archi.Name) Then
-                        My.Computer.FileSystem.DeleteFile(archivo_copy + "/" + archi.Name)
+                        If revertir_mover Then
+                            My.Computer.FileSystem.MoveFile(archivo_copy + "/" + archi.Name, archi.FullName)
+                        Else
+                            My.Computer.FileSystem.DeleteFile(archivo_copy + "/" + archi.Name)
+                        End If
                     End If
                     'Y si está vacio el archivo??.
                     If My.Computer.FileSystem.DirectoryExists(archivo_copy + "/") Then
@@ -486,7 +512,11 @@ Public Class Auto1
                 End If
                 If My.Computer.FileSystem.DirectoryExists(archivo_copy + "/") Then
                     If My.Computer.FileSystem.FileExists(archivo_copy + "/" + archi.Name) Then
-                        My.Computer.FileSystem.DeleteFile(archivo_copy + "/" + archi.Name)
+                        If revertir_mover Then
+                            My.Computer.FileSystem.MoveFile(archivo_copy + "/" + archi.Name, archi.FullName)
+                        Else
+                            My.Computer.FileSystem.DeleteFile(archivo_copy + "/" + archi.Name)
+                        End If
                     End If
                     'Y si está vacio el archivo??.
                     If My.Computer.FileSystem.DirectoryExists(archivo_copy + "/") Then

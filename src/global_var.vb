@@ -57,7 +57,7 @@ Module global_var
 
                     Diagnostics.Process.Start(psi)
                     fase = 6
-                    Diagnostics.Process.Start("OrganizadorDeFotos.exe")
+                    Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "/OrganizadorDeFotos.exe")
                     End
                 End If
             Else
@@ -72,6 +72,7 @@ Module global_var
             If fase = 1 Then MsgBox("Error: No se puede conectar al servidor. Puede que el servidor este fuera de servicio en este momento. Compruebe su conexión a internet o contacte con el soporte tecnico. 0x1")
             If fase = 2 Then MsgBox("Error: No se puede leer la versión. Compruebe su conexión a internet o contacte con el sporte tecnico. 0x2")
             If fase = 3 Then MsgBox("Error: No se puede actualizar la aplicación (R). Compruebe que el archivo original es accesible. 0x3")
+            If fase = 4 Then My.Computer.FileSystem.MoveFile(My.Application.Info.DirectoryPath & "/ODF_OLD.exe", Application.ExecutablePath, True)
             If fase = 4 Then MsgBox("Error: No se puede descargar la actualización. Puede que el servidor este fuera de servicio en este momento. Compruebe su conexión a internet o contacte con el soporte tecnico. 0x4")
             If fase = 5 Then MsgBox("Error: No se puede actualizar la aplicación (CMD). Compruebe que el archivo original es accesible y Windows este instalado correctamente. 0x5")
             If fase = 6 Then MsgBox("Error: No se puede iniciar la aplicación actualizada. Compruebe que el archivo actualizado es accesible y no has cambiado el nombre. Puede iniciarlo manualmente desde la ruta de la aplicación original. 0x6")

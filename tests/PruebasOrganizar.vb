@@ -6,16 +6,19 @@ Public Class PruebasOrganizar
     <Fact>
     Sub Organizar_pone_cada_archivo_en_la_carpeta_de_su_fecha()
         Dim origen = FotosDePrueba()
+        Dim destino As String
         For Each caso In {("d", "", False, "3 MAYO"), ("m", "Viaje", False, "Viaje - MAYO 2019"),
                           ("y", "", False, "FOTOGRAFIAS 2019"), ("y", "Viaje", True, "2019+++DURANTE+++2019"),
                           ("r", "", False, "FOTOGRAFIAS 2019/MAYO 2019/3 MAYO"), ("r", "Viaje", False, "Viaje - 2019/Viaje - MAYO 2019/Viaje - 3 MAYO"),
                           ("r", "", True, "2019/MAYO/3")}
-            Dim destino = CarpetaNueva()
+            destino = CarpetaNueva()
             Ejecutar(origen, destino, caso.Item1, caso.Item2, caso.Item3)
             Assert.True(File.Exists(Path.Combine(destino, caso.Item4, "a.jpg")), caso.ToString())
             Assert.Equal(2, Archivos(destino).Length)
         Next
         Assert.Equal(2, Archivos(origen).Length)
+        ' Los archivos ya están en el destino: la copia falla y el resumen la da por sin terminar.
+        Assert.Equal("Proceso sin terminar", Ejecutar(origen, destino, "r", "", True).Label10.Text)
 
         Dim destinoMover = CarpetaNueva()
         Dim resumen = Ejecutar(origen, destinoMover, "d", mover:=True)
@@ -69,6 +72,17 @@ Public Class PruebasOrganizar
         resumen = Ejecutar(origen, destino, "y", durante:=Sub(auto) Responder(Sub() auto.Button2.PerformClick(), "Revertir"))
         Assert.Equal("Revertir operación", resumen.Label10.Text)
         Assert.Empty(Directory.GetFileSystemEntries(destino))
+        Assert.Equal(2, Archivos(origen).Length)
+
+        ' Al mover por meses se revierte tras el primer archivo: vuelve al origen y la carpeta del mes
+        ' conserva lo que ya tenía.
+        Dim otra = Path.Combine(destino, "MAYO 2019", "otra.jpg")
+        Directory.CreateDirectory(Path.GetDirectoryName(otra))
+        File.WriteAllText(otra, "otra")
+        Ejecutar(origen, destino, "m", mover:=True, durante:=
+            Sub(auto) AddHandler auto.Label5.TextChanged,
+                Sub() If auto.Label5.Text.StartsWith("Copiando") Then auto.BeginInvoke(New Action(Sub() Responder(Sub() auto.Button2.PerformClick(), "Revertir"))))
+        Assert.Equal({otra}, Archivos(destino))
         Assert.Equal(2, Archivos(origen).Length)
     End Sub
 End Class
