@@ -291,12 +291,7 @@ Public Class Auto1
     Private Sub Subproceso_mover_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles subproceso_mover.RunWorkerCompleted
         If e.Error IsNot Nothing Then
             tipo_proceso = "can"
-            cant_tamañorestante = Math.Round(((cantidad_pura_total - cantidad_pura) / 1024 / 1024), 2).ToString
-            If cant_tamañorestante > 1024 Then
-                cant_tamañorestante = Math.Round(cant_tamañorestante.ToString / 1024, 2).ToString + " GB"
-            Else
-                cant_tamañorestante = cant_tamañorestante.ToString + " MB"
-            End If
+            TamañoTransferido()
         End If
         Label5.Text = "Finalizando..."
         Button1.Enabled = False
@@ -376,14 +371,7 @@ Public Class Auto1
             Button2.Enabled = False
             ' Late-bound string arithmetic: e.g. 120 total and 45 remaining gives 75 transferred.
             cant_archivostransferidos = cant_archivostotal.ToString - cant_archivosrestantes.ToString
-            ' This is the size already handled, total minus remaining, e.g. 500 MB total and 200
-            ' MB left gives 300.
-            cant_tamañorestante = Math.Round(((cantidad_pura_total - cantidad_pura) / 1024 / 1024), 2).ToString
-            If cant_tamañorestante > 1024 Then
-                cant_tamañorestante = Math.Round(cant_tamañorestante.ToString / 1024, 2).ToString + " GB"
-            Else
-                cant_tamañorestante = cant_tamañorestante.ToString + " MB"
-            End If
+            TamañoTransferido()
             ProgressBar1.Value = 0
 
             tiempo.Enabled = False
@@ -402,8 +390,32 @@ Public Class Auto1
         End If
     End Sub
 
+    ''' <summary>
+    ''' Sets cant_tamañorestante to the size already handled, total minus remaining, e.g. 500 MB
+    ''' total and 200 MB left gives 300.
+    ''' </summary>
+    Private Sub TamañoTransferido()
+        cant_tamañorestante = Math.Round(((cantidad_pura_total - cantidad_pura) / 1024 / 1024), 2).ToString
+        If cant_tamañorestante > 1024 Then
+            cant_tamañorestante = Math.Round(cant_tamañorestante.ToString / 1024, 2).ToString + " GB"
+        Else
+            cant_tamañorestante = cant_tamañorestante.ToString + " MB"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Undoes one file of the run: a moved file goes back to the source, a copy is deleted.
+    ''' </summary>
+    Private Sub RevertirArchivo(carpeta As String, archi As FileInfo, mover As Boolean)
+        If mover Then
+            My.Computer.FileSystem.MoveFile(carpeta + "/" + archi.Name, archi.FullName)
+        Else
+            My.Computer.FileSystem.DeleteFile(carpeta + "/" + archi.Name)
+        End If
+    End Sub
+
     Private Sub Subproceso_revertir_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles subproceso_revertir.DoWork
-        ' A move is reverted by moving each file back to the source; a copy by deleting the copy.
+        ' Read before the loop sets tipo_proceso to "rev".
         Dim revertir_mover As Boolean = tipo_proceso = "m"
         For Each archi As FileInfo In archivos
             ' Set inside the loop, so with an empty source folder tipo_proceso keeps its earlier
@@ -416,11 +428,7 @@ Public Class Auto1
                 Try
                     If My.Computer.FileSystem.DirectoryExists(archivo_copy + "/") Then
                         If My.Computer.FileSystem.FileExists(archivo_copy + "/" + archi.Name) Then
-                            If revertir_mover Then
-                                My.Computer.FileSystem.MoveFile(archivo_copy + "/" + archi.Name, archi.FullName)
-                            Else
-                                My.Computer.FileSystem.DeleteFile(archivo_copy + "/" + archi.Name)
-                            End If
+                            RevertirArchivo(archivo_copy, archi, revertir_mover)
                         End If
                     End If
                     'Y si está vacio el archivo??.
@@ -447,11 +455,7 @@ Public Class Auto1
                 Dim archivo_copy As String = ruta_salida + "\" + arg_prefijo + Meses(archi.LastWriteTime.Month).ToString + " " + archi.LastWriteTime.Year.ToString
                 If My.Computer.FileSystem.DirectoryExists(archivo_copy + "/") Then
                     If My.Computer.FileSystem.FileExists(archivo_copy + "/" + archi.Name) Then
-                        If revertir_mover Then
-                            My.Computer.FileSystem.MoveFile(archivo_copy + "/" + archi.Name, archi.FullName)
-                        Else
-                            My.Computer.FileSystem.DeleteFile(archivo_copy + "/" + archi.Name)
-                        End If
+                        RevertirArchivo(archivo_copy, archi, revertir_mover)
                     End If
                 End If
 
@@ -482,11 +486,7 @@ Public Class Auto1
 
                 If My.Computer.FileSystem.DirectoryExists(archivo_copy + "/") Then
                     If My.Computer.FileSystem.FileExists(archivo_copy + "/" + archi.Name) Then
-                        If revertir_mover Then
-                            My.Computer.FileSystem.MoveFile(archivo_copy + "/" + archi.Name, archi.FullName)
-                        Else
-                            My.Computer.FileSystem.DeleteFile(archivo_copy + "/" + archi.Name)
-                        End If
+                        RevertirArchivo(archivo_copy, archi, revertir_mover)
                     End If
                     'Y si está vacio el archivo??.
                     If My.Computer.FileSystem.DirectoryExists(archivo_copy + "/") Then
@@ -512,11 +512,7 @@ Public Class Auto1
                 End If
                 If My.Computer.FileSystem.DirectoryExists(archivo_copy + "/") Then
                     If My.Computer.FileSystem.FileExists(archivo_copy + "/" + archi.Name) Then
-                        If revertir_mover Then
-                            My.Computer.FileSystem.MoveFile(archivo_copy + "/" + archi.Name, archi.FullName)
-                        Else
-                            My.Computer.FileSystem.DeleteFile(archivo_copy + "/" + archi.Name)
-                        End If
+                        RevertirArchivo(archivo_copy, archi, revertir_mover)
                     End If
                     'Y si está vacio el archivo??.
                     If My.Computer.FileSystem.DirectoryExists(archivo_copy + "/") Then
