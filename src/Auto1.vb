@@ -151,7 +151,7 @@ Public Class Auto1
             Me.Invoke(Sub() Label5.Text = proc)
             ' Codes are "d", "m", "y" and "r"; any other value copies nothing but still subtracts
             ' the file size below.
-            If tipo_oraganizar = "d" Then   'Ordenar por dias
+            If tipo_organizar = "d" Then   'Ordenar por dias
                 'Creamos una cadena de texto con la nueva ruta a crear
                 Dim archivo_copy As String = ruta_salida + "\" + arg_prefijo + archi.LastWriteTime.Day.ToString + " " + Meses(archi.LastWriteTime.Month).ToString
                 'Creamos el directorio en caso de que no exista
@@ -175,7 +175,7 @@ Public Class Auto1
                 cant_archivosrestantes -= 1
 
                 cant_archivostransferidos += 1
-            ElseIf tipo_oraganizar = "m" Then   'Ordenar por meses
+            ElseIf tipo_organizar = "m" Then   'Ordenar por meses
                 'Creamos una cadena de texto con la nueva ruta a crear
                 Dim archivo_copy As String = ruta_salida + "\" + arg_prefijo + Meses(archi.LastWriteTime.Month).ToString + " " + archi.LastWriteTime.Year.ToString
                 'Creamos el directorio en caso de que no exista
@@ -195,7 +195,7 @@ Public Class Auto1
                 cant_archivosrestantes -= 1
 
                 cant_archivostransferidos += 1
-            ElseIf tipo_oraganizar = "y" Then   'Ordenar todo metido dentro de la ruta:  (ruta\FOTOGRAFIAS año\archivos)
+            ElseIf tipo_organizar = "y" Then   'Ordenar todo metido dentro de la ruta:  (ruta\FOTOGRAFIAS año\archivos)
 
                 Dim archivo_copy As String = ruta_salida + "\" + arg_prefijo + archi.LastWriteTime.Year.ToString
 
@@ -231,7 +231,7 @@ Public Class Auto1
                 cant_archivosrestantes -= 1
 
                 cant_archivostransferidos += 1
-            ElseIf tipo_oraganizar = "r" Then
+            ElseIf tipo_organizar = "r" Then
                 'La creación se deberia de hacer siempre en 3 pasos
                 Dim archivo_copy As String = ruta_salida + "\" + "FOTOGRAFIAS " + archi.LastWriteTime.Year.ToString + "\" + Meses(archi.LastWriteTime.Month).ToString + " " + archi.LastWriteTime.Year.ToString + "\" + archi.LastWriteTime.Day.ToString + " " + Meses(archi.LastWriteTime.Month).ToString
 
@@ -422,7 +422,7 @@ Public Class Auto1
             ' code and the summary does not show a revert.
             tipo_proceso = "rev"
 
-            If tipo_oraganizar = "d" Then   'Ordenar por dias
+            If tipo_organizar = "d" Then   'Ordenar por dias
                 Dim archivo_copy As String = ruta_salida + "\" + arg_prefijo + archi.LastWriteTime.Day.ToString + " " + Meses(archi.LastWriteTime.Month).ToString
                 ' Any failure on this file is caught and the file is still counted as done.
                 Try
@@ -451,7 +451,7 @@ Public Class Auto1
                 End Try
 
 
-            ElseIf tipo_oraganizar = "m" Then
+            ElseIf tipo_organizar = "m" Then
                 Dim archivo_copy As String = ruta_salida + "\" + arg_prefijo + Meses(archi.LastWriteTime.Month).ToString + " " + archi.LastWriteTime.Year.ToString
                 If My.Computer.FileSystem.DirectoryExists(archivo_copy + "/") Then
                     If My.Computer.FileSystem.FileExists(archivo_copy + "/" + archi.Name) Then
@@ -471,7 +471,7 @@ Public Class Auto1
 
                 cant_archivosrestantes -= 1
 
-            ElseIf tipo_oraganizar = "y" Then
+            ElseIf tipo_organizar = "y" Then
                 Dim archivo_copy As String
                 ' The same folder that the mover chose: "FOTOGRAFIAS 2019", "Viaje - 2019", or
                 ' "2019+++DURANTE+++2019" whenever arg_año_alt is set.
@@ -500,7 +500,7 @@ Public Class Auto1
 
                 cant_archivosrestantes -= 1
 
-            ElseIf tipo_oraganizar = "r" Then
+            ElseIf tipo_organizar = "r" Then
                 Dim archivo_copy As String = ruta_salida + "\" + "FOTOGRAFIAS " + archi.LastWriteTime.Year.ToString + "\" + Meses(archi.LastWriteTime.Month).ToString + " " + archi.LastWriteTime.Year.ToString + "\" + archi.LastWriteTime.Day.ToString + " " + Meses(archi.LastWriteTime.Month).ToString
                 If arg_prefijo <> "" Then
                     archivo_copy = ruta_salida + "\" + arg_prefijo + archi.LastWriteTime.Year.ToString + "\" + arg_prefijo + Meses(archi.LastWriteTime.Month).ToString + " " + archi.LastWriteTime.Year.ToString + "\" + arg_prefijo + archi.LastWriteTime.Day.ToString + " " + Meses(archi.LastWriteTime.Month).ToString
@@ -619,15 +619,15 @@ Public Class Auto1
             cant_tamañorestante = cant_archivostamaño
         End If
 
-        If tipo_oraganizar = "d" Then
-            tipo_oraganizar = "Individual por Dias"
-        ElseIf tipo_oraganizar = "m" Then
-            tipo_oraganizar = "Individual por Meses"
-        ElseIf tipo_oraganizar = "y" Then
-            tipo_oraganizar = "Individual por Años"
+        If tipo_organizar = "d" Then
+            tipo_organizar = "Individual por Dias"
+        ElseIf tipo_organizar = "m" Then
+            tipo_organizar = "Individual por Meses"
+        ElseIf tipo_organizar = "y" Then
+            tipo_organizar = "Individual por Años"
         Else
             ' Any code other than d, m or y is shown as the root layout.
-            tipo_oraganizar = "Raiz (Dias, Meses y Años)"
+            tipo_organizar = "Raiz (Dias, Meses y Años)"
         End If
 
         Dim allDrives() As DriveInfo = DriveInfo.GetDrives()

@@ -26,13 +26,13 @@ Public Class AñadirFotos
             tipo_proceso = "m"
         End If
         If RadioButton3.Checked Then
-            tipo_oraganizar = "d"
+            tipo_organizar = "d"
         ElseIf RadioButton4.Checked Then
-            tipo_oraganizar = "m"
+            tipo_organizar = "m"
         ElseIf RadioButton5.Checked Then
-            tipo_oraganizar = "y"
+            tipo_organizar = "y"
         Else
-            tipo_oraganizar = "r"
+            tipo_organizar = "r"
         End If
         arg_prefijo = TextBox3.Text
         arg_año_alt = CheckBox1.Checked

@@ -4,7 +4,7 @@ Public Class MainMenu
         'Limpiar memoria RAM de variables
         'Lista de variables agregadas a globoal_var
         tipo_proceso = Nothing
-        tipo_oraganizar = Nothing
+        tipo_organizar = Nothing
         arg_prefijo = Nothing
         arg_año_alt = Nothing
         arg_raiz_solonumeros = Nothing

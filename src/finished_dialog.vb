@@ -2,7 +2,7 @@ Public Class finished_dialog
     Private Sub finished_dialog_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Auto1 deja en global_var las estadisticas del proceso terminado
         Label10.Text = tipo_proceso
-        Label11.Text = tipo_oraganizar
+        Label11.Text = tipo_organizar
         Label12.Text = cant_archivostotal
         Label13.Text = cant_archivostamaño
         Label14.Text = cant_archivostransferidos

@@ -1,7 +1,7 @@
 Imports System.Runtime.InteropServices
 Imports OrganizadorDeFotos.global_var
 Module global_var
-    Public tipo_proceso, tipo_oraganizar, arg_prefijo As String
+    Public tipo_proceso, tipo_organizar, arg_prefijo As String
     Public arg_año_alt, arg_raiz_solonumeros As Boolean
     Public ruta_entrada, ruta_salida As String
 
