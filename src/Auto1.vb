@@ -2,8 +2,7 @@ Imports System.IO
 
 Public Class Auto1
     Dim enable_work As Boolean = True
-    Dim i As Integer = 0
-    Dim tiempo_i As Long = 0
+    Dim estado_pausa As Integer = 0
     Dim tiempo_s As Long = 0
     Dim tiempo_m As Long = 0
     Dim tiempo_h As Long = 0
@@ -306,8 +305,8 @@ Public Class Auto1
 #End Region
 #Region "SubProRevertir"
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click   'Pausar
-        ' i is 0 while running and 1 while paused; each click flips it.
-        If i = 0 Then
+        ' estado_pausa is 0 while running and 1 while paused; each click flips it.
+        If estado_pausa = 0 Then
             'Pausar el proceso
             ChangeProgBarColor(ProgressBar1, ProgressBarColor.Yellow)
             enable_work = False
@@ -316,11 +315,11 @@ Public Class Auto1
             Button1.Image = My.Resources._continue
             ' Cancel stays disabled while paused and is enabled again on resume.
             Button2.Enabled = False
-            i += 1
+            estado_pausa += 1
             tiempo.Enabled = False
         Else
             'for button1, prevent exeption
-            i = 1
+            estado_pausa = 1
             ChangeProgBarColor(ProgressBar1, ProgressBarColor.Green)
             enable_work = True
             Label5.Text = "Procesando..."
@@ -328,7 +327,7 @@ Public Class Auto1
             Button1.Image = My.Resources.wmploc_0155
             Button2.Enabled = True
             tiempo.Enabled = True
-            i = 0
+            estado_pausa = 0
         End If
 
     End Sub
