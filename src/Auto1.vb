@@ -54,12 +54,12 @@ Public Class Auto1
             'ToString() entrega el eltre del num en una string 
             cant_archivostamaño = Math.Round(cant_archivostamaño / 1024, 2).ToString + " GB"
         Else
-            cant_archivostamaño = cant_archivostamaño.ToString + " MB"
+            cant_archivostamaño = cant_archivostamaño + " MB"
         End If
         'Establecer numero maximo de archivos para la barra de progreso
         cant_archivosrestantes = Label12.Text
         ProgressBar1.Maximum = cant_archivosrestantes
-        Label12.Text = Label12.Text.ToString + " (" + cant_archivostamaño.ToString + ")"
+        Label12.Text = Label12.Text + " (" + cant_archivostamaño + ")"
 
         Label13.Text = Label12.Text
         cant_tamañorestante = cant_archivostamaño
@@ -152,7 +152,7 @@ Public Class Auto1
             ' the file size below.
             If tipo_organizar = "d" Then   'Ordenar por dias
                 'Creamos una cadena de texto con la nueva ruta a crear
-                Dim archivo_copy As String = ruta_salida + "\" + arg_prefijo + archi.LastWriteTime.Day.ToString + " " + Meses(archi.LastWriteTime.Month).ToString
+                Dim archivo_copy As String = ruta_salida + "\" + arg_prefijo + archi.LastWriteTime.Day.ToString + " " + Meses(archi.LastWriteTime.Month)
                 'Creamos el directorio en caso de que no exista
                 Directory.CreateDirectory(archivo_copy)
                 'Solo copiamos el archivo
@@ -176,7 +176,7 @@ Public Class Auto1
                 cant_archivostransferidos += 1
             ElseIf tipo_organizar = "m" Then   'Ordenar por meses
                 'Creamos una cadena de texto con la nueva ruta a crear
-                Dim archivo_copy As String = ruta_salida + "\" + arg_prefijo + Meses(archi.LastWriteTime.Month).ToString + " " + archi.LastWriteTime.Year.ToString
+                Dim archivo_copy As String = ruta_salida + "\" + arg_prefijo + Meses(archi.LastWriteTime.Month) + " " + archi.LastWriteTime.Year.ToString
                 'Creamos el directorio en caso de que no exista
                 Directory.CreateDirectory(archivo_copy)
                 'Solo copiamos el archivo
@@ -196,7 +196,7 @@ Public Class Auto1
                 cant_archivostransferidos += 1
             ElseIf tipo_organizar = "y" Then   'Ordenar todo metido dentro de la ruta:  (ruta\FOTOGRAFIAS año\archivos)
 
-                Dim archivo_copy As String = ruta_salida + "\" + arg_prefijo + archi.LastWriteTime.Year.ToString
+                Dim archivo_copy As String
 
                 If arg_prefijo = "" Then
                     ' Without a prefix the year folder is "FOTOGRAFIAS 2019"; with one it is
@@ -232,16 +232,16 @@ Public Class Auto1
                 cant_archivostransferidos += 1
             ElseIf tipo_organizar = "r" Then
                 'La creación se deberia de hacer siempre en 3 pasos
-                Dim archivo_copy As String = ruta_salida + "\" + "FOTOGRAFIAS " + archi.LastWriteTime.Year.ToString + "\" + Meses(archi.LastWriteTime.Month).ToString + " " + archi.LastWriteTime.Year.ToString + "\" + archi.LastWriteTime.Day.ToString + " " + Meses(archi.LastWriteTime.Month).ToString
+                Dim archivo_copy As String
 
                 If arg_prefijo = "" Then
-                    archivo_copy = ruta_salida + "\" + "FOTOGRAFIAS " + archi.LastWriteTime.Year.ToString + "\" + Meses(archi.LastWriteTime.Month).ToString + " " + archi.LastWriteTime.Year.ToString + "\" + archi.LastWriteTime.Day.ToString + " " + Meses(archi.LastWriteTime.Month).ToString
+                    archivo_copy = ruta_salida + "\" + "FOTOGRAFIAS " + archi.LastWriteTime.Year.ToString + "\" + Meses(archi.LastWriteTime.Month) + " " + archi.LastWriteTime.Year.ToString + "\" + archi.LastWriteTime.Day.ToString + " " + Meses(archi.LastWriteTime.Month)
                 Else
-                    archivo_copy = ruta_salida + "\" + arg_prefijo + archi.LastWriteTime.Year.ToString + "\" + arg_prefijo + Meses(archi.LastWriteTime.Month).ToString + " " + archi.LastWriteTime.Year.ToString + "\" + arg_prefijo + archi.LastWriteTime.Day.ToString + " " + Meses(archi.LastWriteTime.Month).ToString
+                    archivo_copy = ruta_salida + "\" + arg_prefijo + archi.LastWriteTime.Year.ToString + "\" + arg_prefijo + Meses(archi.LastWriteTime.Month) + " " + archi.LastWriteTime.Year.ToString + "\" + arg_prefijo + archi.LastWriteTime.Day.ToString + " " + Meses(archi.LastWriteTime.Month)
                 End If
                 'Esto se ah inchado, osea que me invento una cadena TEXTO :(
                 If arg_raiz_solonumeros = True Then
-                    archivo_copy = ruta_salida + "\" + archi.LastWriteTime.Year.ToString + "\" + Meses(archi.LastWriteTime.Month).ToString + "\" + archi.LastWriteTime.Day.ToString
+                    archivo_copy = ruta_salida + "\" + archi.LastWriteTime.Year.ToString + "\" + Meses(archi.LastWriteTime.Month) + "\" + archi.LastWriteTime.Day.ToString
                 End If
                 ' CreateDirectory makes every missing level of the path and does nothing for
                 ' levels that already exist.
@@ -271,15 +271,15 @@ Public Class Auto1
 
             ' Bytes left in MB to two places, e.g. 1,610,612,736 bytes gives 1536, which is over
             ' 1024 and becomes "1.5 GB".
-            Dim conversion As Double = Math.Round(cantidad_pura.ToString / 1024 / 1024, 2)
+            Dim conversion As Double = Math.Round(cantidad_pura / 1024 / 1024, 2)
             cant_tamañorestante = conversion.ToString
             If cant_tamañorestante > 1024 Then
-                conversion = Math.Round(cant_tamañorestante.ToString / 1024, 2)
+                conversion = Math.Round(cant_tamañorestante / 1024, 2)
                 cant_tamañorestante = conversion.ToString + " GB"
             Else
-                cant_tamañorestante = cant_tamañorestante.ToString + " MB"
+                cant_tamañorestante = cant_tamañorestante + " MB"
             End If
-            Me.Invoke(Sub() Label13.Text = cant_archivosrestantes.ToString + " (" + cant_tamañorestante.ToString + ")")
+            Me.Invoke(Sub() Label13.Text = cant_archivosrestantes.ToString + " (" + cant_tamañorestante + ")")
         Next
     End Sub
     ''' <summary>
@@ -369,7 +369,7 @@ Public Class Auto1
             Button1.Enabled = False
             Button2.Enabled = False
             ' Late-bound string arithmetic: e.g. 120 total and 45 remaining gives 75 transferred.
-            cant_archivostransferidos = cant_archivostotal.ToString - cant_archivosrestantes.ToString
+            cant_archivostransferidos = cant_archivostotal - cant_archivosrestantes
             TamañoTransferido()
             ProgressBar1.Value = 0
 
@@ -396,9 +396,9 @@ Public Class Auto1
     Private Sub TamañoTransferido()
         cant_tamañorestante = Math.Round(((cantidad_pura_total - cantidad_pura) / 1024 / 1024), 2).ToString
         If cant_tamañorestante > 1024 Then
-            cant_tamañorestante = Math.Round(cant_tamañorestante.ToString / 1024, 2).ToString + " GB"
+            cant_tamañorestante = Math.Round(cant_tamañorestante / 1024, 2).ToString + " GB"
         Else
-            cant_tamañorestante = cant_tamañorestante.ToString + " MB"
+            cant_tamañorestante = cant_tamañorestante + " MB"
         End If
     End Sub
 
@@ -422,7 +422,7 @@ Public Class Auto1
             tipo_proceso = "rev"
 
             If tipo_organizar = "d" Then   'Ordenar por dias
-                Dim archivo_copy As String = ruta_salida + "\" + arg_prefijo + archi.LastWriteTime.Day.ToString + " " + Meses(archi.LastWriteTime.Month).ToString
+                Dim archivo_copy As String = ruta_salida + "\" + arg_prefijo + archi.LastWriteTime.Day.ToString + " " + Meses(archi.LastWriteTime.Month)
                 ' Any failure on this file is caught and the file is still counted as done.
                 Try
                     If My.Computer.FileSystem.DirectoryExists(archivo_copy + "/") Then
@@ -451,7 +451,7 @@ Public Class Auto1
 
 
             ElseIf tipo_organizar = "m" Then
-                Dim archivo_copy As String = ruta_salida + "\" + arg_prefijo + Meses(archi.LastWriteTime.Month).ToString + " " + archi.LastWriteTime.Year.ToString
+                Dim archivo_copy As String = ruta_salida + "\" + arg_prefijo + Meses(archi.LastWriteTime.Month) + " " + archi.LastWriteTime.Year.ToString
                 If My.Computer.FileSystem.DirectoryExists(archivo_copy + "/") Then
                     If My.Computer.FileSystem.FileExists(archivo_copy + "/" + archi.Name) Then
                         RevertirArchivo(archivo_copy, archi, revertir_mover)
@@ -500,14 +500,14 @@ Public Class Auto1
                 cant_archivosrestantes -= 1
 
             ElseIf tipo_organizar = "r" Then
-                Dim archivo_copy As String = ruta_salida + "\" + "FOTOGRAFIAS " + archi.LastWriteTime.Year.ToString + "\" + Meses(archi.LastWriteTime.Month).ToString + " " + archi.LastWriteTime.Year.ToString + "\" + archi.LastWriteTime.Day.ToString + " " + Meses(archi.LastWriteTime.Month).ToString
+                Dim archivo_copy As String
                 If arg_prefijo <> "" Then
-                    archivo_copy = ruta_salida + "\" + arg_prefijo + archi.LastWriteTime.Year.ToString + "\" + arg_prefijo + Meses(archi.LastWriteTime.Month).ToString + " " + archi.LastWriteTime.Year.ToString + "\" + arg_prefijo + archi.LastWriteTime.Day.ToString + " " + Meses(archi.LastWriteTime.Month).ToString
+                    archivo_copy = ruta_salida + "\" + arg_prefijo + archi.LastWriteTime.Year.ToString + "\" + arg_prefijo + Meses(archi.LastWriteTime.Month) + " " + archi.LastWriteTime.Year.ToString + "\" + arg_prefijo + archi.LastWriteTime.Day.ToString + " " + Meses(archi.LastWriteTime.Month)
                 Else
-                    archivo_copy = ruta_salida + "\" + "FOTOGRAFIAS " + archi.LastWriteTime.Year.ToString + "\" + Meses(archi.LastWriteTime.Month).ToString + " " + archi.LastWriteTime.Year.ToString + "\" + archi.LastWriteTime.Day.ToString + " " + Meses(archi.LastWriteTime.Month).ToString
+                    archivo_copy = ruta_salida + "\" + "FOTOGRAFIAS " + archi.LastWriteTime.Year.ToString + "\" + Meses(archi.LastWriteTime.Month) + " " + archi.LastWriteTime.Year.ToString + "\" + archi.LastWriteTime.Day.ToString + " " + Meses(archi.LastWriteTime.Month)
                 End If
                 If arg_raiz_solonumeros = True Then
-                    archivo_copy = ruta_salida + "\" + archi.LastWriteTime.Year.ToString + "\" + Meses(archi.LastWriteTime.Month).ToString + "\" + archi.LastWriteTime.Day.ToString
+                    archivo_copy = ruta_salida + "\" + archi.LastWriteTime.Year.ToString + "\" + Meses(archi.LastWriteTime.Month) + "\" + archi.LastWriteTime.Day.ToString
                 End If
                 If My.Computer.FileSystem.DirectoryExists(archivo_copy + "/") Then
                     If My.Computer.FileSystem.FileExists(archivo_copy + "/" + archi.Name) Then
@@ -531,15 +531,15 @@ Public Class Auto1
 
             cantidad_pura -= archi.Length
 
-            Dim conversion As Double = Math.Round(cantidad_pura.ToString / 1024 / 1024, 2)
+            Dim conversion As Double = Math.Round(cantidad_pura / 1024 / 1024, 2)
             cant_tamañorestante = conversion.ToString
             If cant_tamañorestante > 1024 Then
-                conversion = Math.Round(cant_tamañorestante.ToString / 1024, 2)
+                conversion = Math.Round(cant_tamañorestante / 1024, 2)
                 cant_tamañorestante = conversion.ToString + " GB"
             Else
-                cant_tamañorestante = cant_tamañorestante.ToString + " MB"
+                cant_tamañorestante = cant_tamañorestante + " MB"
             End If
-            Me.Invoke(Sub() Label13.Text = cant_archivosrestantes.ToString + " (" + cant_tamañorestante.ToString + ")")
+            Me.Invoke(Sub() Label13.Text = cant_archivosrestantes.ToString + " (" + cant_tamañorestante + ")")
         Next
     End Sub
     Private Sub Subproceso_revertir_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles subproceso_revertir.RunWorkerCompleted
@@ -571,9 +571,6 @@ Public Class Auto1
             tiempo_m = 0
 
         End If
-        sec = tiempo_s
-        min = tiempo_m
-        hrs = tiempo_h
 
 
         If tiempo_s < 10 Then
@@ -634,13 +631,13 @@ Public Class Auto1
         For Each d As DriveInfo In allDrives
             ' Matches the first segment of ruta_salida, e.g. "D:\Fotos" gives "D:\"; a path with
             ' no drive letter matches nothing and leaves cant_capacidadrestante unchanged.
-            If d.Name = (Split(ruta_salida, "\")(0).ToString() + "\") Then
+            If d.Name = (Split(ruta_salida, "\")(0) + "\") Then
                 'Propiedades de instancia
                 cant_capacidadrestante = Math.Round((d.TotalFreeSpace) / 1024 / 1024, 2).ToString
                 If cant_capacidadrestante > 1024 Then
-                    cant_capacidadrestante = Math.Round(cant_capacidadrestante.ToString / 1024, 2).ToString + " GB"
+                    cant_capacidadrestante = Math.Round(cant_capacidadrestante / 1024, 2).ToString + " GB"
                 Else
-                    cant_capacidadrestante = cant_capacidadrestante.ToString + " MB"
+                    cant_capacidadrestante = cant_capacidadrestante + " MB"
                 End If
 
             End If

@@ -1,5 +1,4 @@
 Imports System.Runtime.InteropServices
-Imports OrganizadorDeFotos.global_var
 Module global_var
     Public tipo_proceso, tipo_organizar, arg_prefijo As String
     Public arg_año_alt, arg_raiz_solonumeros As Boolean
@@ -46,7 +45,7 @@ Module global_var
             If Version.TryParse(sLine.Trim, versionRemota) AndAlso versionRemota > My.Application.Info.Version Then
                 Dim update As MsgBoxResult = MsgBox("¡Buenas noticias!, hay una nueva actualización." & vbCrLf & vbCrLf & "¿Deseas actualizar ahora?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Actualización " & sLine & " " & My.Application.Info.Title)
                 If update = MsgBoxResult.Yes Then
-                    Dim Result As Integer = MessageBox.Show("Actualizando programa, espere un momento..." & vbCrLf & "Pulse Aceptar para comenzar instalación.", "Actualizador", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show("Actualizando programa, espere un momento..." & vbCrLf & "Pulse Aceptar para comenzar instalación.", "Actualizador", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     fase = 3
                     My.Computer.FileSystem.RenameFile(Application.ExecutablePath, "ODF_OLD.exe")
                     fase = 4
@@ -61,7 +60,7 @@ Module global_var
                     End
                 End If
             Else
-                If mostrarMensaje = True Then Dim Result As Integer = MessageBox.Show("No hay nuevas actualizaciones.", "Actualizador", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                If mostrarMensaje = True Then MessageBox.Show("No hay nuevas actualizaciones.", "Actualizador", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
             Try
                 objReader.Close()
