@@ -12,7 +12,8 @@ Public Class Auto1
     Dim cantidad_pura_total As Long = 0
     Dim cantidad_pura As Long = 0
     Dim cant_archivosrestantes As Long = 0
-    ' The source files as listed at load: the revert goes through them even once they were moved.
+    ' The source files as listed at load: the mover works through them, and so does the revert,
+    ' even once they were moved.
     Dim archivos() As FileInfo
 
 
@@ -130,8 +131,6 @@ Public Class Auto1
     Private Sub Subproceso_mover_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles subproceso_mover.DoWork
         'Inside this code, we only need to copy the listed files with the different methods of asignation
         'Kind of asignations can vary from location to location, but for any separation I will use "/" code, wich is cross-platform
-        Dim directoryData As New DirectoryInfo(ruta_entrada)
-        Dim archivos() As FileInfo = directoryData.GetFiles
         For Each archi As FileInfo In archivos
             ' Pause works only between files: the worker polls enable_work every 250 ms before
             ' starting the next file, so a copy already running always finishes first.
